@@ -28,4 +28,24 @@ Public Class StartTests
         Assert.True(details.IsDisposed)
     End Sub
 
+
+    <Fact>
+    Public Sub AboutShowsItsTextAndBackHidesItToBeShownAgain()
+        Dim about As frmAbout = Nothing
+        OnShown(Sub(form)
+                    about = form
+                    about.mnuBack.PerformClick()
+                End Sub)
+
+        modMain.Main({})
+
+        Dim text As String = New System.ComponentModel.ComponentResourceManager(GetType(frmAbout)).GetString("txtAbout.Text")
+        Assert.False(about.Visible)
+        Assert.False(about.IsDisposed)
+        Assert.Equal(text, about.txtAbout.Text)
+        about.Show()
+        Assert.Equal(text, about.txtAbout.Text)
+        about.Dispose()
+    End Sub
+
 End Class
