@@ -28,7 +28,6 @@ Public Class StartTests
         Assert.True(details.IsDisposed)
     End Sub
 
-
     <Fact>
     Public Sub AboutShowsItsTextAndBackHidesItToBeShownAgain()
         Dim about As frmAbout = Nothing
